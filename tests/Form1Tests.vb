@@ -10,6 +10,12 @@ Public Class Form1Tests
         Return form.Controls(name)
     End Function
 
+    Private Shared Sub TypeInto(ByVal form As Form1, ByVal first As String, ByVal second As String, ByVal third As String)
+        Box(form, "one").Text = first
+        Box(form, "two").Text = second
+        Box(form, "three").Text = third
+    End Sub
+
     <Fact>
     Public Sub StartFlagsTheEmptyBoxes()
         Using form As New Form1
@@ -25,9 +31,7 @@ Public Class Form1Tests
     Public Sub TypingThreeNumbersShowsTheirAverage()
         Using form As New Form1
             form.Show()
-            Box(form, "one").Text = "1"
-            Box(form, "two").Text = "2"
-            Box(form, "three").Text = "4"
+            TypeInto(form, "1", "2", "4")
             Assert.Equal("2.33333333333333", Box(form, "answer").Text)
         End Using
     End Sub
@@ -36,9 +40,7 @@ Public Class Form1Tests
     Public Sub AWrongBoxTurnsRedUntilItParses()
         Using form As New Form1
             form.Show()
-            Box(form, "one").Text = "1"
-            Box(form, "two").Text = "x"
-            Box(form, "three").Text = "4"
+            TypeInto(form, "1", "x", "4")
             Assert.Equal(Color.White, Box(form, "one").BackColor)
             Assert.Equal(Color.Red, Box(form, "two").BackColor)
             Assert.Equal(Color.White, Box(form, "three").BackColor)
